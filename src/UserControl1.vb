@@ -83,9 +83,7 @@ Public Class UserControl1
     End Sub
 
     Private Sub TxtIp4_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtIp4.TextChanged
-        If TxtIp1.Text.Length = TxtIp1.MaxLength Then
-            LOCIP.Text = TxtIp1.Text + "." + TxtIp2.Text + "." + TxtIp3.Text + "." + TxtIp4.Text
-        End If
+        LOCIP.Text = TxtIp1.Text + "." + TxtIp2.Text + "." + TxtIp3.Text + "." + TxtIp4.Text
 
         Dim strIn As String
         strIn = TxtIp4.Text

@@ -68,4 +68,19 @@ Public Class UserControl1Tests
         ctlIp.ParentForm.Close()
     End Sub
 
+    <Fact>
+    Public Sub PartFourAssemblesAddressIntoLocip()
+        Dim ctlIp = ShowControl()
+        TypeInto(ctlIp.TxtIp1, "10.")
+        TypeInto(ctlIp.TxtIp2, "0.")
+        TypeInto(ctlIp.TxtIp3, "0.")
+        TypeInto(ctlIp.TxtIp4, "5")
+        Assert.Equal("10.0.0.5", ctlIp.LOCIP.Text)
+        ' A dot typed at the end of part 4 is dropped from it and from the address.
+        TypeInto(ctlIp.TxtIp4, ".")
+        Assert.Equal("5", ctlIp.TxtIp4.Text)
+        Assert.Equal("10.0.0.5", ctlIp.LOCIP.Text)
+        ctlIp.ParentForm.Close()
+    End Sub
+
 End Class
