@@ -20,8 +20,8 @@ Public Class UserControl1
 
         If intiIn > 0 Then
 
-            ' Only the last character is dropped, so a dot typed at the end turns "19." into "19".
-            strIn = Strings.Left(strIn, Len(strIn) - 1)
+            ' The dot itself is dropped, wherever it was typed: "19." and "1.9" both turn into "19".
+            strIn = Strings.Left(strIn, intiIn - 1) + Mid(strIn, intiIn + 1)
             ' Assigning Text raises TextChanged again; that pass finds no dot left when only one
             ' was typed.
             TxtIp1.Text = strIn
@@ -47,7 +47,7 @@ Public Class UserControl1
 
         If intiIn > 0 Then
 
-            strIn = Strings.Left(strIn, Len(strIn) - 1)
+            strIn = Strings.Left(strIn, intiIn - 1) + Mid(strIn, intiIn + 1)
             TxtIp2.Text = strIn
             TxtIp3.Select()
 
@@ -71,7 +71,7 @@ Public Class UserControl1
 
         If intiIn > 0 Then
 
-            strIn = Strings.Left(strIn, Len(strIn) - 1)
+            strIn = Strings.Left(strIn, intiIn - 1) + Mid(strIn, intiIn + 1)
             TxtIp3.Text = strIn
             TxtIp4.Select()
 
@@ -91,7 +91,7 @@ Public Class UserControl1
         Dim intiIn As Integer
         intiIn = InStr(strIn, ".") 'Find first char .
         If intiIn > 0 Then
-            strIn = Strings.Left(strIn, Len(strIn) - 1)
+            strIn = Strings.Left(strIn, intiIn - 1) + Mid(strIn, intiIn + 1)
             TxtIp4.Text = strIn
             LOCIP.Text = TxtIp1.Text + "." + TxtIp2.Text + "." + TxtIp3.Text + "." + TxtIp4.Text
         End If
