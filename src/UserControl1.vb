@@ -15,13 +15,13 @@ Public Class UserControl1
         Dim strIn As String
         strIn = TxtIp1.Text
 
-        Dim intiIn As Integer
-        intiIn = InStr(strIn, ".") 'Find first char .
+        Dim intDotPos As Integer
+        intDotPos = InStr(strIn, ".") 'Find first char .
 
-        If intiIn > 0 Then
+        If intDotPos > 0 Then
 
             ' The dot itself is dropped, wherever it was typed: "19." and "1.9" both turn into "19".
-            strIn = Strings.Left(strIn, intiIn - 1) + Mid(strIn, intiIn + 1)
+            strIn = Strings.Left(strIn, intDotPos - 1) + Mid(strIn, intDotPos + 1)
             ' Assigning Text raises TextChanged again; that pass finds no dot left when only one
             ' was typed.
             TxtIp1.Text = strIn
@@ -42,12 +42,12 @@ Public Class UserControl1
         Dim strIn As String
         strIn = TxtIp2.Text
 
-        Dim intiIn As Integer
-        intiIn = InStr(strIn, ".") 'Find first char .
+        Dim intDotPos As Integer
+        intDotPos = InStr(strIn, ".") 'Find first char .
 
-        If intiIn > 0 Then
+        If intDotPos > 0 Then
 
-            strIn = Strings.Left(strIn, intiIn - 1) + Mid(strIn, intiIn + 1)
+            strIn = Strings.Left(strIn, intDotPos - 1) + Mid(strIn, intDotPos + 1)
             TxtIp2.Text = strIn
             TxtIp3.Select()
 
@@ -66,12 +66,12 @@ Public Class UserControl1
         Dim strIn As String
         strIn = TxtIp3.Text
 
-        Dim intiIn As Integer
-        intiIn = InStr(strIn, ".") 'Find first char .
+        Dim intDotPos As Integer
+        intDotPos = InStr(strIn, ".") 'Find first char .
 
-        If intiIn > 0 Then
+        If intDotPos > 0 Then
 
-            strIn = Strings.Left(strIn, intiIn - 1) + Mid(strIn, intiIn + 1)
+            strIn = Strings.Left(strIn, intDotPos - 1) + Mid(strIn, intDotPos + 1)
             TxtIp3.Text = strIn
             TxtIp4.Select()
 
@@ -88,10 +88,10 @@ Public Class UserControl1
         Dim strIn As String
         strIn = TxtIp4.Text
 
-        Dim intiIn As Integer
-        intiIn = InStr(strIn, ".") 'Find first char .
-        If intiIn > 0 Then
-            strIn = Strings.Left(strIn, intiIn - 1) + Mid(strIn, intiIn + 1)
+        Dim intDotPos As Integer
+        intDotPos = InStr(strIn, ".") 'Find first char .
+        If intDotPos > 0 Then
+            strIn = Strings.Left(strIn, intDotPos - 1) + Mid(strIn, intDotPos + 1)
             TxtIp4.Text = strIn
             LOCIP.Text = TxtIp1.Text + "." + TxtIp2.Text + "." + TxtIp3.Text + "." + TxtIp4.Text
         End If
